@@ -445,6 +445,14 @@ Public Class frmOption
         End If
     End Sub
 
+    Private Sub lstSelectFormat_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Console.WriteLine("lstSelectFormat.MouseDown")
+        ' 左ボタンを押した位置を記録する（lstSelectFormat_MouseMove がドラッグ開始の判定に使う）
+        If e.Button = MouseButtons.Left Then
+            mouseDownPoint = New Point(e.X, e.Y)
+        End If
+    End Sub
+
     Private Sub lstSelectFormat_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstSelectFormat.MouseUp
         Console.WriteLine("lstSelectFormat.MouseUp")
         mouseDownPoint = Point.Empty
@@ -513,17 +521,17 @@ Public Class frmOption
     End Sub
 
     Private Sub rdoKougo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoKougo.CheckedChanged
-        ' CheckedChanged fires for both the button being checked and the one being cleared.
-        ' ViewOutputLayout is therefore called for the cleared layout as well.
-        ViewOutputLayout(Me.rchJunjoSample, 1)
+        ' CheckedChanged fires for both the button being checked and the one being cleared,
+        ' so only the checked button shows its layout.
+        If rdoKougo.Checked Then ViewOutputLayout(Me.rchJunjoSample, 1)
     End Sub
 
     Private Sub rdoToiSonota_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoToiSonota.CheckedChanged
-        ViewOutputLayout(Me.rchJunjoSample, 2)
+        If rdoToiSonota.Checked Then ViewOutputLayout(Me.rchJunjoSample, 2)
     End Sub
 
     Private Sub rdoBetubetu_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoBetubetu.CheckedChanged
-        ViewOutputLayout(Me.rchJunjoSample, 3)
+        If rdoBetubetu.Checked Then ViewOutputLayout(Me.rchJunjoSample, 3)
     End Sub
 
     Private Sub btnAddTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddTemplate.Click

@@ -521,17 +521,17 @@ Public Class frmOption
     End Sub
 
     Private Sub rdoKougo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoKougo.CheckedChanged
-        ' CheckedChanged fires for both the button being checked and the one being cleared,
-        ' so only the checked button shows its layout.
-        If rdoKougo.Checked Then ViewOutputLayout(Me.rchJunjoSample, 1)
+        ' CheckedChanged fires for both the button being checked and the one being cleared.
+        ' ViewOutputLayout is therefore called for the cleared layout as well.
+        ViewOutputLayout(Me.rchJunjoSample, 1)
     End Sub
 
     Private Sub rdoToiSonota_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoToiSonota.CheckedChanged
-        If rdoToiSonota.Checked Then ViewOutputLayout(Me.rchJunjoSample, 2)
+        ViewOutputLayout(Me.rchJunjoSample, 2)
     End Sub
 
     Private Sub rdoBetubetu_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoBetubetu.CheckedChanged
-        If rdoBetubetu.Checked Then ViewOutputLayout(Me.rchJunjoSample, 3)
+        ViewOutputLayout(Me.rchJunjoSample, 3)
     End Sub
 
     Private Sub btnAddTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddTemplate.Click

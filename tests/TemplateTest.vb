@@ -121,6 +121,32 @@ Public Class TemplateTest
                   End Sub)
     End Sub
 
+    'リストの上ではテンプレート名をヒントに出し、項目をドラッグするとそのファイルを渡す（xdotool で実際にドラッグする）
+    <Test()> Public Sub HoverShowsTipAndDragOffersFile()
+        UseOption(Sub(f)
+                      Dim lst As ListBox = f.lstSelectFormat
+                      Dim r As Rectangle = lst.GetItemRectangle(1)
+                      Dim pt As Point
+                      Dim sOffered As Object = Nothing
+                      Dim oXdo As Process
+
+                      f.TabControl1.SelectedIndex = 1
+                      Raise(lst, "OnMouseEnter", EventArgs.Empty)
+                      Raise(lst, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, r.X + 5, r.Y + 3, 0))
+                      Raise(lst, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, r.X + 6, r.Y + 3, 0))
+                      Assert.AreEqual("A4縦.dot", f.ToolTipPaperFormat.GetToolTip(lst))
+
+                      AddHandler lst.DragEnter, Sub(sender, e) sOffered = e.Data.GetData(DataFormats.FileDrop)
+                      pt = lst.PointToScreen(New Point(r.X + 5, r.Y + 3))
+                      oXdo = Process.Start("xdotool", String.Format("mousemove {0} {1} sleep 0.3 mousedown 1 sleep 0.3 mousemove {0} {2} sleep 0.3 mousemove {0} {3} sleep 0.3 mouseup 1 sleep 0.5 click 1", pt.X, pt.Y, pt.Y + 3, pt.Y + 6))
+                      Do Until oXdo.HasExited
+                          Application.DoEvents()
+                          Threading.Thread.Sleep(20)
+                      Loop
+                      Assert.AreEqual({pb_typSubject.sTempDir & "\word\A4縦.dot"}, sOffered)
+                  End Sub)
+    End Sub
+
     '交互・問題・その他・別々（ボタンか絵）を押すと、その順序の見本を表示する
     <Test()> Public Sub ClickingOrderShowsSample()
         UseOption(Sub(f)

@@ -20,8 +20,9 @@ Public Class TemplateTest
         IO.File.WriteAllText(NewSourceFile, "")
     End Function
 
-    'Word / 一太郎 を切り替えると、そのフォルダのテンプレートが並ぶ
+    'Word / 一太郎 を切り替えると、そのフォルダのテンプレート（だけ）が並ぶ
     <Test()> Public Sub SwitchingWordProListsItsTemplates()
+        IO.File.WriteAllText(IO.Path.Combine(pv_sTempDir, "ICHITARO", "メモ.txt"), "")
         UseOption(Sub(f)
                       f.rdoIchitaro.PerformClick()
                       Assert.AreEqual(9, f.lstSelectFormat.Items.Count)

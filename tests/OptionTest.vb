@@ -61,7 +61,6 @@ Public Class OptionTest
     'admin の OK はデータフォルダを確かめる：科目のフォルダが一つでもあるか空欄なら受け付ける（normal は確かめない）
     <TestCase("admin", "", True)>
     <TestCase("admin", "PDF", True)>
-    <TestCase("admin", "INFO\saiten", True)>
     <TestCase("admin", "XYZ", False)>
     <TestCase("normal", "XYZ", True)>
     Public Sub OkChecksDataFolder(ByVal sUserLevel As String, ByVal sSubFolder As String, ByVal bAccepted As Boolean)

@@ -241,9 +241,8 @@ Public Class frmOption
                 If IO.File.Exists(sFileName) = False Then
                     Exit Sub
                 End If
-                ' The extension match is case-sensitive, so ".DOT" falls to Case Else and aborts
-                ' the drop.
-                Select Case IO.Path.GetExtension(sFileName)
+                ' The extension match ignores case, so ".DOT" is copied like ".dot".
+                Select Case IO.Path.GetExtension(sFileName).ToLower
                     Case ".dot", ".dotx"
                         If Me.rdoWord.Checked Then
                             Try
@@ -313,7 +312,7 @@ Public Class frmOption
                     Exit Sub
                 End If
 
-                Select Case IO.Path.GetExtension(sFileName)
+                Select Case IO.Path.GetExtension(sFileName).ToLower
                     Case ".dot", ".dotx"
                         If Me.rdoWord.Checked = False Then
                             e.Effect = DragDropEffects.None
@@ -421,7 +420,7 @@ Public Class frmOption
                 ' subfolder chosen by extension.
                 sTemplate = lbox.Items.Item(nPos)
 
-                Select Case IO.Path.GetExtension(sTemplate)
+                Select Case IO.Path.GetExtension(sTemplate).ToLower
                     Case ".dot", ".dotx"
                         sTemplate = pb_typSubject.sTempDir & "\word\" & sTemplate
                     Case ".jtt", ".jttc"
@@ -473,6 +472,7 @@ Public Class frmOption
             Dim sFileName As String
             Dim sPictureFile As String
             Dim nLen As Integer
+            Dim oOldImage As System.Drawing.Image
 
             ' The preview name is the item name minus its last four characters plus ".bmp". For
             ' example, "A4縦.dot" gives "A4縦.bmp", while "T.dotx" gives "T..bmp", which falls back
@@ -497,8 +497,11 @@ Public Class frmOption
                 End If
             End If
 
-            ' Image.FromFile keeps the bitmap file open until the image is disposed.
+            ' Image.FromFile keeps the bitmap file open until the image is disposed, so the
+            ' previous preview is disposed once the new one is shown.
+            oOldImage = pBoxFormat.Image
             pBoxFormat.Image = Image.FromFile(sPictureFile)
+            If Not IsNothing(oOldImage) Then oOldImage.Dispose()
 
         Catch ex As Exception
             MessageBox.Show("frmOption:lstSelectFormat_SelectedIndexChanged：" & Err.Number & vbCrLf & Err.Description, _
@@ -566,7 +569,7 @@ Public Class frmOption
                     If IO.File.Exists(sFileName) = False Then
                         Exit Sub
                     End If
-                    Select Case IO.Path.GetExtension(sFileName)
+                    Select Case IO.Path.GetExtension(sFileName).ToLower
                         Case ".dot", ".dotx"
                             If Me.rdoWord.Checked Then
                                 Try
@@ -685,17 +688,17 @@ Public Class frmOption
     End Sub
 
     ''' <summary>
-    ''' Delete is disabled for the default template and for built-in templates. All checks run only
-    ''' when sDefaultTemplate is set; otherwise Delete stays enabled.
+    ''' Delete is disabled for the default template, for built-in templates and when nothing is
+    ''' selected. The built-in check runs even when sDefaultTemplate is not set.
     ''' </summary>
     Private Sub ContextMenuStripPaperFormat_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStripPaperFormat.Opening
         Dim bFlag As Boolean
         Dim sSysFiles As String
         Dim sSelected As String
 
-        bFlag = True
-        If Not IsNothing(pb_typSubject.sDefaultTemplate) Then
-            sSelected = lstSelectFormat.SelectedItem
+        sSelected = lstSelectFormat.SelectedItem
+        bFlag = Not IsNothing(sSelected)
+        If bFlag Then
             If pb_typSubject.sDefaultTemplate = sSelected Then
                 bFlag = False
             Else

@@ -160,7 +160,7 @@ Module modConfig
 
         lstSelectFormat.Items.Clear()
         For Each sFileName In sFiles
-            If Array.IndexOf(sExt, IO.Path.GetExtension(sFileName)) >= 0 Then
+            If Array.IndexOf(sExt, IO.Path.GetExtension(sFileName).ToLower) >= 0 Then
                 lstSelectFormat.Items.Add(IO.Path.GetFileName(sFileName))
             End If
         Next

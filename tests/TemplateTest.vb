@@ -32,9 +32,11 @@ Public Class TemplateTest
                   End Sub)
     End Sub
 
-    'ﾃﾝﾌﾟﾚｰﾄ追加は選んだファイルをフォルダに写し、一覧を更新して既定のテンプレートを選び直す
-    <Test()> Public Sub AddTemplateCopiesChosenFile()
-        Dim sFile As String = NewSourceFile("自作.dot")
+    'ﾃﾝﾌﾟﾚｰﾄ追加は選んだファイルをフォルダに写し、一覧を更新して既定のテンプレートを選び直す（拡張子の大文字小文字は問わない）
+    <TestCase("自作.dot")>
+    <TestCase("大文字.DOT")>
+    Public Sub AddTemplateCopiesChosenFile(ByVal sName As String)
+        Dim sFile As String = NewSourceFile(sName)
 
         UseOption(Sub(f)
                       f.TabControl1.SelectedIndex = 1
@@ -44,14 +46,15 @@ Public Class TemplateTest
                                     Press(dlg, "Open")
                                 End Sub)
                       f.btnAddTemplate.PerformClick()
-                      Assert.IsTrue(IO.File.Exists(IO.Path.Combine(pv_sTempDir, "word", "自作.dot")))
-                      CollectionAssert.Contains(f.lstSelectFormat.Items, "自作.dot")
+                      Assert.IsTrue(IO.File.Exists(IO.Path.Combine(pv_sTempDir, "word", sName)))
+                      CollectionAssert.Contains(f.lstSelectFormat.Items, sName)
                       Assert.AreEqual("A4縦.dot", f.lstSelectFormat.SelectedItem)
                   End Sub)
     End Sub
 
     'ドロップはファイルがすべてあり、選択中のワープロに合うときだけ受け付ける
     <TestCase("自作.dot", True, True)>
+    <TestCase("自作.DOT", True, True)>
     <TestCase("自作.jtt", True, False)>
     <TestCase("自作.jtt", False, True)>
     <TestCase("自作.txt", True, False)>
@@ -79,14 +82,17 @@ Public Class TemplateTest
                   End Sub)
     End Sub
 
-    '右クリックの削除は、既定のテンプレートと組み込みのテンプレートでは使えない
-    <TestCase("A4縦.dot", False)>
-    <TestCase("B5横.dot", False)>
-    <TestCase("自作.dot", True)>
-    Public Sub DeleteIsDisabledForDefaultAndBuiltIn(ByVal sTemplate As String, ByVal bEnabled As Boolean)
+    '右クリックの削除は、既定のテンプレートと組み込みのテンプレート（既定がなくても）と未選択では使えない
+    <TestCase("A4縦.dot", True, False)>
+    <TestCase("B5横.dot", False, False)>
+    <TestCase("自作.dot", True, True)>
+    <TestCase(Nothing, True, False)>
+    Public Sub DeleteIsDisabledForDefaultAndBuiltIn(ByVal sTemplate As String, ByVal bDefault As Boolean, ByVal bEnabled As Boolean)
         IO.File.WriteAllText(IO.Path.Combine(pv_sTempDir, "word", "自作.dot"), "")
+        If Not bDefault Then pb_typSubject.sDefaultTemplate = Nothing
         UseOption(Sub(f)
-                      f.lstSelectFormat.SelectedItem = sTemplate
+                      '未選択は、ワープロを選び直して一覧を作り直したとき
+                      If sTemplate Is Nothing Then f.rdoWord.PerformClick() Else f.lstSelectFormat.SelectedItem = sTemplate
                       f.ContextMenuStripPaperFormat.Show(f.lstSelectFormat, New Point(5, 5))
                       Assert.AreEqual(bEnabled, f.ToolStripMenuItemDelete.Enabled)
                       f.ContextMenuStripPaperFormat.Close()
@@ -116,9 +122,12 @@ Public Class TemplateTest
         End Using
         UseOption(Sub(f)
                       f.lstSelectFormat.SelectedItem = "B5縦.dot"
-                      Assert.AreEqual(New Size(30, 20), f.pBoxFormat.Image.Size)
+                      Dim oImage As Drawing.Image = f.pBoxFormat.Image
+                      Assert.AreEqual(New Size(30, 20), oImage.Size)
                       f.lstSelectFormat.SelectedItem = "B5横.dot"
                       Assert.AreEqual(New Size(100, 100), f.pBoxFormat.Image.Size)
+                      '前のプレビューは破棄されている（ファイルを開いたままにしない）
+                      Assert.Throws(Of ArgumentException)(Function() oImage.Width)
                   End Sub)
     End Sub
 

@@ -406,9 +406,6 @@ Public Class frmOption
                 Dim sTemplate As String
                 Dim sTemplateFiles() As String
                 Dim dobj As DataObject
-                Dim dde As DragDropEffects
-
-                lbox = DirectCast(sender, ListBox)
 
                 nPos = lbox.IndexFromPoint(e.X, e.Y)
 
@@ -435,7 +432,7 @@ Public Class frmOption
                 dobj = New DataObject(DataFormats.FileDrop, sTemplateFiles)
                 ' DoDragDrop blocks until the drag ends. mouseDownPoint is cleared afterwards, so
                 ' one press starts at most one drag.
-                dde = lbox.DoDragDrop(dobj, DragDropEffects.Copy)
+                lbox.DoDragDrop(dobj, DragDropEffects.Copy)
 
                 mouseDownPoint = Point.Empty
 

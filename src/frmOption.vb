@@ -690,7 +690,7 @@ Public Class frmOption
     ''' </summary>
     Private Sub ContextMenuStripPaperFormat_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStripPaperFormat.Opening
         Dim bFlag As Boolean
-        Dim sSysFiles As String
+        Dim sSysFile As String
         Dim sSelected As String
 
         sSelected = lstSelectFormat.SelectedItem
@@ -699,17 +699,17 @@ Public Class frmOption
             If pb_typSubject.sDefaultTemplate = sSelected Then
                 bFlag = False
             Else
-                For Each sSysFiles In pv_csSystemTemplate
+                For Each sSysFile In pv_csSystemTemplate
                     If Me.rdoWord.Checked Then
                         ' A built-in name is compared by base name plus ".dot" (or ".jtt" below),
                         ' ignoring case. For example, "A4縦.dot" matches "a4縦.dot", but "A4縦.dotx"
                         ' does not.
-                        If (IO.Path.GetFileNameWithoutExtension(sSysFiles) & ".dot").ToLower = sSelected.ToLower Then
+                        If (IO.Path.GetFileNameWithoutExtension(sSysFile) & ".dot").ToLower = sSelected.ToLower Then
                             bFlag = False
                             Exit For
                         End If
                     Else
-                        If (IO.Path.GetFileNameWithoutExtension(sSysFiles) & ".jtt").ToLower = sSelected.ToLower Then
+                        If (IO.Path.GetFileNameWithoutExtension(sSysFile) & ".jtt").ToLower = sSelected.ToLower Then
                             bFlag = False
                             Exit For
                         End If
